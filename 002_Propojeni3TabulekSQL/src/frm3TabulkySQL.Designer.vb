@@ -24,7 +24,7 @@ Partial Class frm3TabulkySQL
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm3TabulkySQL))
-        Me.DsVzor = New Propojeni3TabulekSQL.dsVzor()
+        Me.DsVzor = New Propojeni3TabulekLINQ.dsVzor()
         Me.TblZakaznikBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblZakaznikTableAdapter = New Propojeni3TabulekSQL.dsVzorTableAdapters.tblZakaznikTableAdapter()
         Me.TableAdapterManager = New Propojeni3TabulekSQL.dsVzorTableAdapters.TableAdapterManager()
@@ -260,7 +260,7 @@ Partial Class frm3TabulkySQL
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DsVzor As Propojeni3TabulekSQL.dsVzor
+    Friend WithEvents DsVzor As Propojeni3TabulekLINQ.dsVzor
     Friend WithEvents TblZakaznikBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblZakaznikTableAdapter As Propojeni3TabulekSQL.dsVzorTableAdapters.tblZakaznikTableAdapter
     Friend WithEvents TableAdapterManager As Propojeni3TabulekSQL.dsVzorTableAdapters.TableAdapterManager

@@ -19,20 +19,27 @@ Public Class frm3TabulkySQL
     End Sub
 
     Private Sub frm3TabulkySQL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGridView takes the first rows that come into an empty bound list for a new row
+        ' of its own and shows none of them, so the grid is bound again once the customers are read.
+        Me.dgvTblZakaznik.DataSource = Nothing
         Me.TblZakaznikTableAdapter.Fill(Me.DsVzor.tblZakaznik)
+        Me.dgvTblZakaznik.DataSource = Me.TblZakaznikBindingSource
 
     End Sub
 
     Private Sub TblZakaznikBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs) Handles TblZakaznikBindingSource.PositionChanged
 
 
+        ' Mono's DataGridView shows none of the rows that come into an empty bound list, so the
+        ' grid is unbound while the products are read.
+        dgvVyrobky.DataSource = Nothing
         NactiDotaz()
 
         dgvVyrobky.DataSource = dtVyrobkyJoin
         ' Headers are set by index, so they follow the SELECT column order.
         dgvVyrobky.Columns(0).HeaderText = "Číslo výrobku"
         dgvVyrobky.Columns(1).HeaderText = "Název výrobku"
-        dgvVyrobky.Columns(2).HeaderText = "Název zákazníka"
+        dgvVyrobky.Columns(2).HeaderText = "Stav výrobku"
 
     End Sub
 
@@ -51,7 +58,9 @@ Public Class frm3TabulkySQL
             "tblVyrobek.Stav_vyrobku, tblVyrobek.Koment " &
             "FROM tblVyrobek INNER JOIN tblPropojovaciZ_V ON tblVyrobek.Cislo_vyrobku = tblPropojovaciZ_V.Cislo_vyrobku " &
             "WHERE (((tblPropojovaciZ_V.Identifikacni_cislo_zakaznika)=?))"
-        Dim strIdZakaznika As String = TblZakaznikBindingSource.Current("Identifikacni_cislo_zakaznika") & ""
+        ' With no current customer (no row, or Mono's position -1 while the list fills) no product is read.
+        Dim strIdZakaznika As String = ""
+        If TblZakaznikBindingSource.Position >= 0 Then strIdZakaznika = TblZakaznikBindingSource.Current("Identifikacni_cislo_zakaznika") & ""
 
         'vyčistíme staré data před naplněním ze sql
         dsVyrobkyJoin.Clear()

@@ -38,11 +38,11 @@ Namespace dsVzorTableAdapters
 
         ''' <summary>
         ''' Adds one parameter for each column, in the order of the command's ? places; each takes
-        ''' its value from the row's column in the given version.
+        ''' its value from the row's column in the given version, and a name of its own.
         ''' </summary>
         Private Shared Sub PridejParametry(ByVal cmd As OleDbCommand, ByVal version As DataRowVersion, ByVal ParamArray sloupce() As String)
             For Each sloupec As String In sloupce
-                Dim parametr = cmd.Parameters.AddWithValue(sloupec, DBNull.Value)
+                Dim parametr = cmd.Parameters.AddWithValue(If(version = DataRowVersion.Original, "Original_", "") & sloupec, DBNull.Value)
                 parametr.SourceColumn = sloupec
                 parametr.SourceVersion = version
             Next

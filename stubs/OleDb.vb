@@ -55,7 +55,7 @@ Namespace Global.System.Data.OleDb
             Sqlite = New SqliteCommand(cmdText, connection.Sqlite)
         End Sub
 
-        ''' <summary>The parameters fill the command's `?` places in the order they are added.</summary>
+        ''' <summary>The parameters fill the command's `?` places in the order they are added; their names must differ.</summary>
         Public ReadOnly Property Parameters As SqliteParameterCollection
             Get
                 Return Sqlite.Parameters

@@ -11,31 +11,24 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
 
         Friend ReadOnly Sqlite As New SqliteConnection()
-        Private strConnectionString As String
 
-        Public Sub New(ByVal connectionString As String)
-            Me.ConnectionString = connectionString
-        End Sub
+        ''' <summary>The OleDb connection string, as given.</summary>
+        Public ReadOnly Property ConnectionString As String
 
         ''' <summary>
-        ''' The OleDb connection string. Its Data Source, with |DataDirectory| expanded as OleDb does,
-        ''' names the data file; a missing file is refused, as by the Access engine.
+        ''' The connection string's Data Source, with |DataDirectory| expanded as OleDb does, names
+        ''' the data file; a missing file is refused, as by the Access engine.
         ''' </summary>
-        Public Property ConnectionString As String
-            Get
-                Return strConnectionString
-            End Get
-            Set(ByVal value As String)
-                Dim dataSource As String = CStr(New DbConnectionStringBuilder() With {.ConnectionString = value}("Data Source"))
-                If dataSource.StartsWith("|DataDirectory|", StringComparison.OrdinalIgnoreCase) Then
-                    Dim dataDirectory As String = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
-                    If String.IsNullOrEmpty(dataDirectory) Then dataDirectory = AppDomain.CurrentDomain.BaseDirectory
-                    dataSource = IO.Path.Combine(dataDirectory, dataSource.Substring("|DataDirectory|".Length).TrimStart("\"c, "/"c))
-                End If
-                Sqlite.ConnectionString = New SqliteConnectionStringBuilder() With {.DataSource = dataSource, .FailIfMissing = True}.ConnectionString
-                strConnectionString = value
-            End Set
-        End Property
+        Public Sub New(ByVal connectionString As String)
+            Dim dataSource As String = CStr(New DbConnectionStringBuilder() With {.ConnectionString = connectionString}("Data Source"))
+            If dataSource.StartsWith("|DataDirectory|", StringComparison.OrdinalIgnoreCase) Then
+                Dim dataDirectory As String = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
+                If String.IsNullOrEmpty(dataDirectory) Then dataDirectory = AppDomain.CurrentDomain.BaseDirectory
+                dataSource = IO.Path.Combine(dataDirectory, dataSource.Substring("|DataDirectory|".Length).TrimStart("\"c, "/"c))
+            End If
+            Sqlite.ConnectionString = New SqliteConnectionStringBuilder() With {.DataSource = dataSource, .FailIfMissing = True}.ConnectionString
+            Me.ConnectionString = connectionString
+        End Sub
 
         Public Sub Close()
             Sqlite.Close()
@@ -67,21 +60,12 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
 
-        Private cmdSelect As OleDbCommand
-
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             Me.SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
+            MyBase.SelectCommand = Me.SelectCommand.Sqlite
         End Sub
 
-        Public Shadows Property SelectCommand As OleDbCommand
-            Get
-                Return cmdSelect
-            End Get
-            Set(ByVal value As OleDbCommand)
-                cmdSelect = value
-                MyBase.SelectCommand = value.Sqlite
-            End Set
-        End Property
+        Public Shadows ReadOnly Property SelectCommand As OleDbCommand
 
         Public Shadows WriteOnly Property InsertCommand As OleDbCommand
             Set(ByVal value As OleDbCommand)

@@ -193,6 +193,7 @@ Partial Class frm3TabulkySQL
         '
         'dgvTblZakaznik
         '
+        Me.dgvTblZakaznik.AllowUserToAddRows = False
         Me.dgvTblZakaznik.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

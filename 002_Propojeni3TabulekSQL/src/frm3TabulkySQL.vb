@@ -10,8 +10,9 @@ Public Class frm3TabulkySQL
 
     Private Sub TblZakaznikBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblZakaznikBindingNavigatorSaveItem.Click
         ' Commits the grid's pending edit into the row first; without it UpdateAll would miss that
-        ' edit.
+        ' edit. Mono's Validate does nothing, so the grid's edit is ended here.
         Me.Validate()
+        Me.dgvTblZakaznik.EndEdit()
         Me.TblZakaznikBindingSource.EndEdit()
         ' Only the customer adapter is set in the manager, so only customer rows are written back.
         Me.TableAdapterManager.UpdateAll(Me.DsVzor)
@@ -19,11 +20,10 @@ Public Class frm3TabulkySQL
     End Sub
 
     Private Sub frm3TabulkySQL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's DataGridView takes the first rows that come into an empty bound list for a new row
-        ' of its own and shows none of them, so the grid is bound again once the customers are read.
-        Me.dgvTblZakaznik.DataSource = Nothing
+        ' Mono's Application shows no dialog for an exception that an event handler leaves, it ends
+        ' the program; so the dataset's refusal (a duplicate or empty number) is shown and work goes on.
+        AddHandler System.Windows.Forms.Application.ThreadException, Sub(s, ev) System.Windows.Forms.MessageBox.Show(ev.Exception.Message)
         Me.TblZakaznikTableAdapter.Fill(Me.DsVzor.tblZakaznik)
-        Me.dgvTblZakaznik.DataSource = Me.TblZakaznikBindingSource
 
     End Sub
 

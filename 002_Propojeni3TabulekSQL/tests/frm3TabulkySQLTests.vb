@@ -59,7 +59,7 @@ Public Class frm3TabulkySQLTests
     Private Shared Function PridejZakaznika(ByVal okno As Form) As DataRowView
         Klikni(okno, "BindingNavigatorAddNewItem")
         Dim zakaznici = Mrizka(okno, "dgvTblZakaznik")
-        zakaznici.CurrentCell = zakaznici.Rows(zakaznici.Rows.Count - 2).Cells(0)
+        zakaznici.CurrentCell = zakaznici.Rows(zakaznici.Rows.Count - 1).Cells(0)
         Application.DoEvents()
         Return Aktualni(okno)
     End Function
@@ -134,9 +134,12 @@ Public Class frm3TabulkySQLTests
         Assert.Empty(Sloupec(Mrizka(okno, "dgvVyrobky"), 0))
         novy("Identifikacni_cislo_zakaznika") = "Z004"
         novy("Nazev_zakaznika") = "Nová firma"
+        zakaznici.CurrentCell = zakaznici.Rows(0).Cells(1)
+        zakaznici.BeginEdit(True)
+        zakaznici.EditingControl.Text = "Novák a spol."
         Klikni(okno, "TblZakaznikBindingNavigatorSaveItem")
 
-        Assert.Equal({"Z001 Novák s.r.o.", "Z004 Nová firma", "Z009 Kovo Svoboda a syn"}, ZakazniciVDatabazi())
+        Assert.Equal({"Z001 Novák a spol.", "Z004 Nová firma", "Z009 Kovo Svoboda a syn"}, ZakazniciVDatabazi())
         okno.Close()
         Assert.Equal({"Z001", "Z004", "Z009"}, Sloupec(Mrizka(Otevri(), "dgvTblZakaznik"), 0).OrderBy(Function(c) c))
     End Sub

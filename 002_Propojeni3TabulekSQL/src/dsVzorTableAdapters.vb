@@ -55,10 +55,6 @@ Namespace dsVzorTableAdapters
             Return Adapter.Fill(dataTable)
         End Function
 
-        Public Function Update(ByVal dataTable As dsVzor.tblZakaznikDataTable) As Integer
-            Return Adapter.Update(dataTable)
-        End Function
-
         Public Function Update(ByVal dataRows() As DataRow) As Integer
             Return Adapter.Update(dataRows)
         End Function

@@ -46,11 +46,10 @@ Public Class frm3TabulkySQLTests
         Return DirectCast(okno.Controls(jmeno), DataGridView)
     End Function
 
-    Private Shared Function Klikni(ByVal okno As Form, ByVal tlacitko As String) As Form
+    Private Shared Sub Klikni(ByVal okno As Form, ByVal tlacitko As String)
         DirectCast(okno.Controls("TblZakaznikBindingNavigator"), BindingNavigator).Items(tlacitko).PerformClick()
         Application.DoEvents()
-        Return okno
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Adds a customer with the navigator and clicks into its row, since Mono's

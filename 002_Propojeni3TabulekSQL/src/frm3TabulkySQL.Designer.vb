@@ -232,6 +232,7 @@ Partial Class frm3TabulkySQL
         '
         'dgvVyrobky
         '
+        Me.dgvVyrobky.AllowUserToAddRows = False
         Me.dgvVyrobky.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgvVyrobky.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

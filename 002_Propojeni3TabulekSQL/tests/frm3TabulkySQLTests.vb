@@ -104,6 +104,8 @@ Public Class frm3TabulkySQLTests
         Assert.Equal({"Šroub M8", "Matice M8", "Podložka 8"}, Sloupec(vyrobky, 1))
         Assert.Equal({"Skladem", "Skladem", "Ve výrobě"}, Sloupec(vyrobky, 2))
 
+        vyrobky.CurrentCell = vyrobky.Rows(vyrobky.Rows.Count - 1).Cells(1)
+        Application.DoEvents()
         Klikni(okno, "BindingNavigatorMoveNextItem")
         Assert.Equal({"104"}, Sloupec(vyrobky, 0))
 
@@ -160,7 +162,14 @@ Public Class frm3TabulkySQLTests
     <Fact>
     Public Sub DeletingEveryCustomerLeavesNoProductsAndAnEmptyDatabase()
         Dim okno = Otevri()
-        For i = 1 To 3
+        Dim zakaznici = Mrizka(okno, "dgvTblZakaznik")
+        zakaznici.CurrentCell = zakaznici.Rows(1).Cells(0)
+        Application.DoEvents()
+        Klikni(okno, "BindingNavigatorDeleteItem")
+        Assert.Equal("Z003", Aktualni(okno)("Identifikacni_cislo_zakaznika"))
+        Assert.Empty(Sloupec(Mrizka(okno, "dgvVyrobky"), 0))
+
+        For i = 1 To 2
             Klikni(okno, "BindingNavigatorDeleteItem")
         Next
 

@@ -27,7 +27,7 @@ Public Class frm3TabulkySQL
 
     End Sub
 
-    Private Sub TblZakaznikBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs) Handles TblZakaznikBindingSource.CurrentChanged
+    Private Sub TblZakaznikBindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles TblZakaznikBindingSource.CurrentChanged
 
 
         ' Mono's DataGridView shows none of the rows that come into an empty bound list, so the
